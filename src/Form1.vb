@@ -1095,9 +1095,9 @@ Public Class Form1
     ''' This runs on every change to Label10, including the mismatch message.
     ''' </summary>
     Private Sub Label10_Click(sender As Object, e As EventArgs) Handles Label10.TextChanged
-        If (h12.AutoCheck = True) Then
+        If (h12.Checked = True) Then
             ComboBox1.Enabled = True
-        ElseIf (h24.AutoCheck = True) Then
+        ElseIf (h24.Checked = True) Then
             ComboBox1.Enabled = False
             Button6.Show()
         End If

@@ -3,8 +3,9 @@ Imports System.Runtime.CompilerServices
 
 ''' <summary>
 ''' Visual Basic's End ends the process that it runs in, so each test's body runs in a child process
-''' of this test program, inside the program's own start: its entry point, with Form1 as the main
-''' window and stubs/ first on PATH. The body starts once the main window is up.
+''' of this test program, inside the program itself: its assembly runs as the entry assembly of an
+''' application domain, with Form1 as the main window and stubs/ first on PATH. The body starts once
+''' the main window is up.
 ''' </summary>
 Public Module Child
     ''' <summary>The exit code of a child whose body ran to its end without End.</summary>
@@ -12,12 +13,19 @@ Public Module Child
     Private InChild As Boolean
 
     Sub Main(args As String())
+        Dim program = AppDomain.CreateDomain("program", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        program.SetData("test", args(0))
+        program.DoCallBack(AddressOf RunTestOnceShown)
+        program.ExecuteAssembly(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ShutisstorV1412.exe"))
+    End Sub
+
+    Private Sub RunTestOnceShown()
         InChild = True
         Dim body As EventHandler = Nothing
         body = Sub(sender, e)
                    RemoveHandler Application.Idle, body
                    Try
-                       Dim test = GetType(Child).Assembly.GetTypes().Select(Function(t) t.GetMethod(args(0))).First(Function(m) m IsNot Nothing)
+                       Dim test = GetType(Child).Assembly.GetTypes().Select(Function(t) t.GetMethod(CStr(AppDomain.CurrentDomain.GetData("test")))).First(Function(m) m IsNot Nothing)
                        test.Invoke(Activator.CreateInstance(test.DeclaringType), Nothing)
                        Environment.Exit(Finished)
                    Catch ex As TargetInvocationException
@@ -26,7 +34,6 @@ Public Module Child
                    End Try
                End Sub
         AddHandler Application.Idle, body
-        GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
     End Sub
 
     ''' <summary>
@@ -76,6 +83,14 @@ Public Module Child
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' The window state that the program set. Under Xvfb no window manager iconifies a window, and
+    ''' Mono's WindowState reads the state back from X, so the form's own record of it is read.
+    ''' </summary>
+    Function StateSet(window As Form) As FormWindowState
+        Return CType(GetType(Form).GetField("window_state", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window), FormWindowState)
+    End Function
 
     ''' <summary>Raises an event of a control or component as Windows Forms does, by its On method.</summary>
     Sub Raise(target As Object, method As String, Optional e As EventArgs = Nothing)

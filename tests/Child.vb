@@ -65,6 +65,7 @@ Public Module Child
             Threading.Thread.Sleep(100)
         Next
         Assert.Equal(commands.OrderBy(Function(c) c), logged.OrderBy(Function(c) c))
+        Directory.Delete(dir, True)
         Return True
     End Function
 

@@ -6,7 +6,10 @@ Public Class update
 
     Private Sub update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim newest As New Version(New System.Net.WebClient().DownloadString(My.Settings.UpdateUrl).Trim())
+            Dim newest As Version
+            Using client As New System.Net.WebClient()
+                newest = New Version(client.DownloadString(My.Settings.UpdateUrl).Trim())
+            End Using
             If (newest > My.Application.Info.Version) Then
                 Label1.Text = "Version " & newest.ToString() & " is available"
             Else

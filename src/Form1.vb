@@ -199,10 +199,13 @@ Public Class Form1
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        ' A time of 0, or a number with no unit picked, arms nothing and leaves the buttons enabled.
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             ' Example: 2 hours gives 2 * 3600 * 10 = 72000 ms per tick, and 100 ticks make
-            ' 7,200,000 ms, which is 2 hours. An entry of 0 gives an interval of 0, which
-            ' Timer.Interval rejects with an exception.
+            ' 7,200,000 ms, which is 2 hours.
             calc = (z * 3600) * 10
             shut.Interval = calc
             shut.Enabled = True
@@ -270,7 +273,7 @@ Public Class Form1
         End If
         If (ProgressBar1.Value = 100) Then
             ' Hibernation is switched on first because shutdown -h only works while it is enabled.
-            Process.Start("powercfg", "-h on")
+            Process.Start("powercfg", "-h on").WaitForExit()
             Process.Start("shutdown", "-h")
             End
         End If
@@ -348,6 +351,9 @@ Public Class Form1
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             calc = (z * 3600) * 10
             restart.Enabled = True
@@ -382,6 +388,9 @@ Public Class Form1
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             calc = (z * 3600) * 10
             logoff.Enabled = True
@@ -409,12 +418,15 @@ Public Class Form1
     ''' </summary>
     Private Sub ht_Click(sender As Object, e As EventArgs) Handles ht.Click
         If (TextBox1.Text = "" Or TextBox1.Text = "Enter the requird time here") Then
-            Process.Start("powercfg", "-h on")
+            Process.Start("powercfg", "-h on").WaitForExit()
             Process.Start("shutdown", "-h")
             End
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             calc = (z * 3600) * 10
             hibernate.Enabled = True
@@ -444,6 +456,9 @@ Public Class Form1
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             calc = (z * 3600) * 10
             sleep.Enabled = True
@@ -473,6 +488,9 @@ Public Class Form1
         End If
         Dim z As Double
         z = Val(TextBox1.Text)
+        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+            Exit Sub
+        End If
         If (hr.Checked = True) Then
             calc = (z * 3600) * 10
             lock.Interval = calc
@@ -755,7 +773,7 @@ Public Class Form1
 
     Private Sub crtime_Tick(sender As Object, e As EventArgs) Handles crtime.Tick
         If (Label9.Text = Label10.Text) Then
-            Shell("shutdown -r 00", vbMinimizedFocus)
+            Shell("shutdown -r -t 00", vbMinimizedFocus)
             End
         End If
 
@@ -763,7 +781,7 @@ Public Class Form1
 
     Private Sub cloff_Tick(sender As Object, e As EventArgs) Handles cloff.Tick
         If (Label9.Text = Label10.Text) Then
-            Shell("shutdown -l 00", vbMinimizedFocus)
+            Shell("shutdown -l", vbMinimizedFocus)
             End
         End If
 
@@ -771,7 +789,7 @@ Public Class Form1
 
     Private Sub chtime_Tick(sender As Object, e As EventArgs) Handles chtime.Tick
         If (Label9.Text = Label10.Text) Then
-            Process.Start("powercfg", "-h on")
+            Process.Start("powercfg", "-h on").WaitForExit()
             Process.Start("shutdown", "-h")
             End
         End If
@@ -971,9 +989,9 @@ Public Class Form1
         y = m.Text
         z = s.Text
         w = ComboBox1.SelectedItem.ToString()
-        ' The hour must be below 25, and minutes and seconds below 60. Otherwise all three fields
+        ' The hour must be below 13, and minutes and seconds below 60. Otherwise all three fields
         ' are emptied and Label10 shows the mismatch message.
-        If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 25 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
+        If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 13 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
 
 
             ' If the clock text contains neither "." nor ":", Label10 is left unchanged.
@@ -1062,7 +1080,7 @@ Public Class Form1
             y = m.Text
             z = s.Text
 
-            If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 25 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
+            If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 24 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
 
 
                 If ([cstr].Contains(".") = True) Then

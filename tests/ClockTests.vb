@@ -97,12 +97,12 @@ Public Class ClockTests
     End Sub
 
     <Fact> Public Sub Restart_at_the_target_time_runs_its_command()
-        If Parent(True, {"shutdown -r 00"}) Then Return
+        If Parent(True, {"shutdown -r -t 00"}) Then Return
         AtClock(MainWindow.crt)
     End Sub
 
     <Fact> Public Sub Logoff_at_the_target_time_runs_its_command()
-        If Parent(True, {"shutdown -l 00"}) Then Return
+        If Parent(True, {"shutdown -l"}) Then Return
         AtClock(MainWindow.clt)
     End Sub
 

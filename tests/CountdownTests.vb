@@ -108,6 +108,21 @@ Public Class CountdownTests
         Assert.InRange(f.ProgressBar1.Value, 1, 3)
     End Sub
 
+    <Fact> Public Sub Zero_or_no_unit_arms_nothing_and_leaves_the_six_enabled()
+        If Parent() Then Return
+        Dim f = MainWindow
+        f.sec.Checked = True
+        f.TextBox1.Text = "0"
+        f.st.PerformClick()
+        f.sec.Checked = False
+        f.TextBox1.Text = "5"
+        f.lt.PerformClick()
+        Assert.False(f.shut.Enabled Or f.logoff.Enabled)
+        For Each button In {f.st, f.rt, f.lt, f.ht, f.rlt, f.et}
+            Assert.True(button.Enabled)
+        Next
+    End Sub
+
     ''' <summary>A one-second countdown: 100 ticks of 10 ms.</summary>
     Private Sub CountDown(button As Button)
         MainWindow.sec.Checked = True

@@ -1,6 +1,9 @@
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
 
+' The children share one X display, and Mono's X11 code fails when another client's windows come and go.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Visual Basic's End ends the process that it runs in, so each test's body runs in a child process
 ''' of this test program, inside the program itself: its assembly runs as the entry assembly of an

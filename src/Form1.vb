@@ -616,7 +616,7 @@ Public Class Form1
     ''' This switches to clock mode. Checking h12 raises h12_CheckedChanged, which shows the AM/PM
     ''' list as the default input path.
     ''' </summary>
-    Private Sub PictureBox2_Click_1(sender As Object, e As EventArgs) Handles cs.Click
+    Private Sub cs_Click(sender As Object, e As EventArgs) Handles cs.Click
         ts.Image = My.Resources.timer
         cs.Image = My.Resources.clk_call
         clkp.Show()
@@ -664,7 +664,7 @@ Public Class Form1
     ''' when Label10 is character-for-character equal to Label9, including leading zeros and the
     ''' designator. Example: a clock reading "09:05:00 PM" never equals "9:5:0 PM".
     ''' </summary>
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles cst.Click
+    Private Sub cst_Click(sender As Object, e As EventArgs) Handles cst.Click
         cstime.Enabled = True
         cstime.Start()
         If (Label10.Text <> "" Or Label10.Text = "Enter the requird time here") Then
@@ -678,7 +678,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles crt.Click
+    Private Sub crt_Click(sender As Object, e As EventArgs) Handles crt.Click
         crtime.Enabled = True
         crtime.Start()
         If (Label10.Text <> "" Or Label10.Text = "Enter the requird time here") Then
@@ -692,7 +692,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles clt.Click
+    Private Sub clt_Click(sender As Object, e As EventArgs) Handles clt.Click
         cloff.Enabled = True
         cloff.Start()
         If (Label10.Text <> "" Or Label10.Text = "Enter the requird time here") Then
@@ -706,7 +706,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles cht.Click
+    Private Sub cht_Click(sender As Object, e As EventArgs) Handles cht.Click
         chtime.Enabled = True
         chtime.Start()
         If (Label10.Text <> "" Or Label10.Text = "Enter the requird time here") Then
@@ -720,7 +720,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles cslt.Click
+    Private Sub cslt_Click(sender As Object, e As EventArgs) Handles cslt.Click
         csleep.Enabled = True
         csleep.Start()
         If (Label10.Text <> "" Or Label10.Text = "Enter the requird time here") Then
@@ -734,7 +734,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles clot.Click
+    Private Sub clot_Click(sender As Object, e As EventArgs) Handles clot.Click
         cltime.Enabled = True
         cltime.Start()
         If (Label10.Text <> "" And Label10.Text <> "Enter the requird time here") Then
@@ -1023,7 +1023,7 @@ Public Class Form1
     ''' Focusing or clicking a field erases its previous value, so a changed hour has to be typed
     ''' again in full.
     ''' </summary>
-    Private Sub h_TextChanged(sender As Object, e As EventArgs) Handles h.GotFocus, h.Click
+    Private Sub h_GotFocus(sender As Object, e As EventArgs) Handles h.GotFocus, h.Click
 
         h.Text = ""
         h.ForeColor = Color.Black
@@ -1034,7 +1034,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub m_TextChanged(sender As Object, e As EventArgs) Handles m.GotFocus, m.Click
+    Private Sub m_GotFocus(sender As Object, e As EventArgs) Handles m.GotFocus, m.Click
         m.Text = ""
         m.ForeColor = Color.Black
 
@@ -1042,7 +1042,7 @@ Public Class Form1
         wn.Show()
     End Sub
 
-    Private Sub s_TextChanged(sender As Object, e As EventArgs) Handles s.GotFocus, s.Click
+    Private Sub s_GotFocus(sender As Object, e As EventArgs) Handles s.GotFocus, s.Click
         s.Text = ""
         s.ForeColor = Color.Black
 
@@ -1066,7 +1066,7 @@ Public Class Form1
     ''' This builds a 24-hour target with no designator. Example: "21:30:00". It only does so while
     ''' ComboBox1 is disabled, which h24_CheckedChanged sets up.
     ''' </summary>
-    Private Sub Button6_Click_1(sender As Object, e As EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         If (ComboBox1.Enabled = True) Then
 
         Else
@@ -1112,7 +1112,7 @@ Public Class Form1
     ''' <summary>
     ''' This runs on every change to Label10, including the mismatch message.
     ''' </summary>
-    Private Sub Label10_Click(sender As Object, e As EventArgs) Handles Label10.TextChanged
+    Private Sub Label10_TextChanged(sender As Object, e As EventArgs) Handles Label10.TextChanged
         If (h12.Checked = True) Then
             ComboBox1.Enabled = True
         ElseIf (h24.Checked = True) Then

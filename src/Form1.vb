@@ -982,29 +982,16 @@ Public Class Form1
     ''' selected and a clock showing "08:15:42 PM", Label10 becomes "09:30:00 PM".
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim [cstr] As String : Dim str As String
-        Dim x, y, z, w As String
-        [cstr] = Label9.Text
-        x = h.Text
-        y = m.Text
-        z = s.Text
-        w = ComboBox1.SelectedItem.ToString()
         ' The hour must be below 13, and minutes and seconds below 60. Otherwise all three fields
         ' are emptied and Label10 shows the mismatch message.
         If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 13 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
 
 
             ' If the clock text contains neither "." nor ":", Label10 is left unchanged.
-            If ([cstr].Contains(".") = True) Then
-                str = x & "." & y & "." & z & " " & w
-
-
-                Label10.Text = str
-            ElseIf ([cstr].Contains(":")) Then
-                Dim str1 As String
-
-                str1 = x & ":" & y & ":" & z & " " & w
-                Label10.Text = str1
+            If (Label9.Text.Contains(".") = True) Then
+                Label10.Text = h.Text & "." & m.Text & "." & s.Text & " " & ComboBox1.SelectedItem.ToString()
+            ElseIf (Label9.Text.Contains(":")) Then
+                Label10.Text = h.Text & ":" & m.Text & ":" & s.Text & " " & ComboBox1.SelectedItem.ToString()
 
             End If
         Else
@@ -1073,26 +1060,13 @@ Public Class Form1
 
             Button6.Visible = True
 
-            Dim str As String : Dim [cstr] As String
-            Dim x, y, z As String
-            [cstr] = Label9.Text
-            x = h.Text
-            y = m.Text
-            z = s.Text
-
             If (IsNumeric(h.Text) And IsNumeric(m.Text) And IsNumeric(s.Text) And Val(h.Text) < 24 And Val(m.Text) < 60 And Val(s.Text) < 60) Then
 
 
-                If ([cstr].Contains(".") = True) Then
-                    str = x & "." & y & "." & z
-
-                    Label10.Text = str
-                ElseIf ([cstr].Contains(":")) Then
-                    Dim str1 As String
-
-                    str1 = x & ":" & y & ":" & z
-
-                    Label10.Text = str1
+                If (Label9.Text.Contains(".") = True) Then
+                    Label10.Text = h.Text & "." & m.Text & "." & s.Text
+                ElseIf (Label9.Text.Contains(":")) Then
+                    Label10.Text = h.Text & ":" & m.Text & ":" & s.Text
 
                 End If
             Else

@@ -49,31 +49,23 @@ Public Class Form1
 
     Private Sub logo_MouseEnter(sender As Object, e As EventArgs) Handles logo.MouseEnter
         logo.ForeColor = Color.MediumTurquoise
-        Dim font As Font
-        font = New Font("Adobe Gothic Std B", 26, FontStyle.Bold)
-        logo.Font = font
+        logo.Font = New Font("Adobe Gothic Std B", 26, FontStyle.Bold)
     End Sub
 
     Private Sub logo_MouseLeave(sender As Object, e As EventArgs) Handles logo.MouseLeave
         logo.ForeColor = Color.LightSeaGreen
-        Dim font As Font
-        font = New Font("Adobe Gothic Std B", 24, FontStyle.Bold)
-        logo.Font = font
+        logo.Font = New Font("Adobe Gothic Std B", 24, FontStyle.Bold)
     End Sub
 
     Private Sub ver_MouseEnter(sender As Object, e As EventArgs) Handles ver.MouseEnter
         ver.ForeColor = Color.MediumTurquoise
-        Dim font As Font
-        font = New Font("Adobe Gothic Std B", 15.25, FontStyle.Bold)
-        ver.Font = font
+        ver.Font = New Font("Adobe Gothic Std B", 15.25, FontStyle.Bold)
 
     End Sub
 
     Private Sub ver_MouseLeave(sender As Object, e As EventArgs) Handles ver.MouseLeave
         ver.ForeColor = Color.LightSeaGreen
-        Dim font As Font
-        font = New Font("Adobe Gothic Std B", 14.25, FontStyle.Bold)
-        ver.Font = font
+        ver.Font = New Font("Adobe Gothic Std B", 14.25, FontStyle.Bold)
 
     End Sub
 
@@ -144,9 +136,7 @@ Public Class Form1
     Private Sub TextBox1_Click(sender As Object, e As EventArgs) Handles TextBox1.Click
         TextBox1.Text = ""
         TextBox1.TextAlign = HorizontalAlignment.Center
-        Dim font As Font
-        font = New Font("Microsoft Sans Serif", 18, FontStyle.Bold)
-        TextBox1.Font = font
+        TextBox1.Font = New Font("Microsoft Sans Serif", 18, FontStyle.Bold)
         TextBox1.ForeColor = Color.Black
 
     End Sub

@@ -147,11 +147,11 @@ Public Class Form1
         If (IsNumeric(TextBox1.Text) = False And TextBox1.Text <> "Enter the requird time here") Then
             TextBox1.Text = ""
         End If
-        Dim x As Integer
-        x = Val(TextBox1.Text)
+        Dim amount As Integer
+        amount = Val(TextBox1.Text)
         ' Hours are capped at 12, matching the tooltip on the hour option. MaxLength 2 already
         ' limits entries to two characters, and anything above 60 is cleared for every unit.
-        If ((hr.Checked = True) And (x > 12)) Then
+        If ((hr.Checked = True) And (amount > 12)) Then
             TextBox1.Text = ""
         End If
         If (Val(TextBox1.Text) > 60) Then
@@ -187,24 +187,24 @@ Public Class Form1
             Shell("shutdown -s -t 00", vbMinimizedFocus)
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
         ' A time of 0, or a number with no unit picked, arms nothing and leaves the buttons enabled.
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
             ' Example: 2 hours gives 2 * 3600 * 10 = 72000 ms per tick, and 100 ticks make
             ' 7,200,000 ms, which is 2 hours.
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             shut.Interval = calc
             shut.Enabled = True
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             shut.Interval = calc
             shut.Enabled = True
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             shut.Interval = calc
             shut.Enabled = True
         End If
@@ -339,21 +339,21 @@ Public Class Form1
             Shell("shutdown -r -t 00", vbMinimizedFocus)
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             restart.Enabled = True
             restart.Interval = calc
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             restart.Enabled = True
             restart.Interval = calc
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             restart.Enabled = True
             restart.Interval = calc
         End If
@@ -376,21 +376,21 @@ Public Class Form1
             Shell("shutdown -l", vbMinimizedFocus)
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             logoff.Enabled = True
             logoff.Interval = calc
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             logoff.Enabled = True
             logoff.Interval = calc
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             logoff.Enabled = True
             logoff.Interval = calc
         End If
@@ -412,21 +412,21 @@ Public Class Form1
             Process.Start("shutdown", "-h")
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             hibernate.Enabled = True
             hibernate.Interval = calc
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             hibernate.Enabled = True
             hibernate.Interval = calc
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             hibernate.Enabled = True
             hibernate.Interval = calc
         End If
@@ -444,21 +444,21 @@ Public Class Form1
             Shell("rundll32.exe powrprof.dll,SetSuspendState 0,1,0", vbMinimizedFocus)
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             sleep.Enabled = True
             sleep.Interval = calc
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             sleep.Enabled = True
             sleep.Interval = calc
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             sleep.Enabled = True
             sleep.Interval = calc
         End If
@@ -476,21 +476,21 @@ Public Class Form1
             Shell("Rundll32.exe User32.dll,LockWorkStation", vbMinimizedFocus)
             End
         End If
-        Dim z As Double
-        z = Val(TextBox1.Text)
-        If (z <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
+        Dim amount As Double
+        amount = Val(TextBox1.Text)
+        If (amount <= 0 Or (hr.Checked = False And min.Checked = False And sec.Checked = False)) Then
             Exit Sub
         End If
         If (hr.Checked = True) Then
-            calc = (z * 3600) * 10
+            calc = (amount * 3600) * 10
             lock.Interval = calc
             lock.Enabled = True
         ElseIf (min.Checked = True) Then
-            calc = (z * 60) * 10
+            calc = (amount * 60) * 10
             lock.Interval = calc
             lock.Enabled = True
         ElseIf (sec.Checked = True) Then
-            calc = z * 10
+            calc = amount * 10
             lock.Interval = calc
             lock.Enabled = True
         End If
